@@ -13,11 +13,11 @@ count_dotnet() { # "Passed!  - Failed:     0, Passed:     5, ..."
 }
 
 for example in 003_Oscillography/example 001_NortaVio/example; do
-  [ -d "$example" ] && { dotnet build "$example" -nologo -v q || status=1; }
+  ls "$example"/*.csproj >/dev/null 2>&1 && { dotnet build "$example" -nologo -v q || status=1; }
 done
 
 for proj in 003_Oscillography/tests 001_NortaVio/tests; do
-  [ -d "$proj" ] || continue
+  ls "$proj"/*.csproj >/dev/null 2>&1 || continue
   dotnet test "$proj" -nologo 2>&1 | tee "$log"
   [ "${PIPESTATUS[0]}" -eq 0 ] || status=1
   count_dotnet

@@ -1,0 +1,36 @@
+''' <summary>
+''' The main window: its menu, and the settings editor inside it.
+''' </summary>
+Public Class MDIForm1
+    Inherits Form
+
+    Friend WithEvents MainMenu As New MenuStrip
+    Friend WithEvents mnuFile As New ToolStripMenuItem With {.Name = "mnuFile", .Tag = "Res10_MDI_M1"}
+    Friend WithEvents mnuExit As New ToolStripMenuItem With {.Name = "mnuExit", .Tag = "Res10_MDI_M10"}
+    Friend WithEvents mnuEdit As New ToolStripMenuItem With {.Name = "mnuEdit", .Tag = "Res10_MDI_M2"}
+    ''' <summary>The image is a blank placeholder.</summary>
+    Friend WithEvents mnuCopy As New ToolStripMenuItem With {.Name = "mnuCopy", .Tag = "Res10_MDI_B20", .Image = New Bitmap(16, 16), .ShortcutKeys = Keys.Control Or Keys.C}
+
+    Public Sub New()
+        Name = "MDIForm1"
+        Text = "elSet2"
+        IsMdiContainer = True
+        Size = New Size(1000, 720)
+        mnuFile.DropDownItems.Add(mnuExit)
+        mnuEdit.DropDownItems.Add(mnuCopy)
+        MainMenu.Items.AddRange(New ToolStripItem() {mnuFile, mnuEdit})
+        MainMenuStrip = MainMenu
+        Controls.Add(MainMenu)
+    End Sub
+
+    Private Sub MDIForm1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LoadResStrings(MainMenu)
+        frmNastavitve.MdiParent = Me
+        frmNastavitve.WindowState = FormWindowState.Maximized
+        frmNastavitve.Show()
+    End Sub
+
+    Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
+        Close()
+    End Sub
+End Class
