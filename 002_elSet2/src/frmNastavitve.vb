@@ -68,7 +68,34 @@ Public Class frmNastavitve
         End Get
     End Property
 
+    ''' <summary>The diagram shown for the chosen logic, or Nothing.</summary>
+    Friend Diagram As LogFunDiagram
+
+    ''' <summary>
+    ''' A logic's diagram, the logic summary, the inputs/outputs summary or the protection summary,
+    ''' as the node asks; other nodes have no graphic.
+    ''' </summary>
+    Private Sub ShowGraphic(ByVal NodeKey As String)
+        pnlGraphic.Controls.Clear()
+        Diagram = Nothing
+        Dim Graphic As Control = Nothing
+        If NodeKey.StartsWith("Pr_Log_") Then
+            Diagram = New LogFunDiagram(NodeKey, True)
+            Graphic = Diagram
+        End If
+        Select Case NodeKey
+            Case "Pr_LogSummary"
+                Graphic = New LogFunSummary
+            Case "Pr_InOutSummary"
+                Graphic = New InOutSummary(MySettings)
+            Case "Pr_ProtSummary"
+                Graphic = New ProtectionSummary(MySettings)
+        End Select
+        If Graphic IsNot Nothing Then pnlGraphic.Controls.Add(Graphic)
+    End Sub
+
     Private Sub tvwGroups_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles tvwGroups.AfterSelect
+        ShowGraphic(e.Node.Name)
         grdSettings.Rows.Clear()
         For Each s As objSetting In MySettings.Settings.Values
             If s.Group = e.Node.Name AndAlso s.Visible Then
@@ -76,6 +103,7 @@ Public Class frmNastavitve
                 grdSettings.Rows(i).Tag = s.Key
             End If
         Next
+        splRight.Panel1Collapsed = (grdSettings.Rows.Count = 0)
     End Sub
 
     ''' <summary>
