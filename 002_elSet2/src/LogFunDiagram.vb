@@ -207,7 +207,7 @@ Friend Class LogFunDiagram
         End Select
     End Sub
 
-    Private Sub CopyDiagram()
+    Friend Sub CopyDiagram()
         Cursor = Cursors.WaitCursor
 
         'gledé na to, da je border velikostiye eno, ustvarimo bitmapo za ena večjo od panela

@@ -30,6 +30,13 @@ Public Class MDIForm1
         frmNastavitve.Show()
     End Sub
 
+    ''' <summary>
+    ''' Puts the shown logic diagram on the clipboard as a bitmap.
+    ''' </summary>
+    Private Sub mnuCopy_Click(sender As Object, e As EventArgs) Handles mnuCopy.Click
+        If frmNastavitve.Diagram IsNot Nothing Then frmNastavitve.Diagram.CopyDiagram()
+    End Sub
+
     Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
         Close()
     End Sub

@@ -144,6 +144,10 @@ Public Class frmNastavitve
                     ComboMenu.Items.Add(New ToolStripMenuItem(Item.Value.Text, Nothing, AddressOf ComboMenu_Click, "Value_" & Item.Key))
                 Next
                 ComboMenu.Show(Cursor.Position)
+            Case "Signal"
+                Using Dialog As New EditFpcSignal With {.SettKey = Key, .Location = Cursor.Position}
+                    If Dialog.ShowDialog(Me) = DialogResult.OK Then SettingChanged(Key)
+                End Using
         End Select
     End Sub
 
@@ -186,5 +190,29 @@ Public Class frmNastavitve
         For Each Row As DataGridViewRow In grdSettings.Rows
             If Row.Tag = Key Then Row.Cells(1).Value = s.Text
         Next
+        If Diagram Is Nothing OrElse Not Key.StartsWith("PF_LG") Then Exit Sub
+
+        ' PF_LG<n>_Tit, _In<k>, _Tim<k> or _Opr<i>: the diagram shows the shown logic's settings.
+        Dim Logic As String = Key.Split("_")(1).Replace("LG", "")
+        Dim Part As String = Key.Split("_")(2)
+        If Part = "Tit" Then
+            Diagram.SetTitle(s.Text, Logic)
+        ElseIf Part.StartsWith("Opr") Then
+            Dim i As Integer = Part.Substring(3)
+            Diagram.Gates(i - 1).Type = s.Reg(1).New_ValueDec
+            ShowInputText(Logic, i + 1)
+        ElseIf Part.StartsWith("In") Or Part.StartsWith("Tim") Then
+            ShowInputText(Logic, Part.Replace("In", "").Replace("Tim", ""))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Input k (2 to 6) shows its gate's timer when gate k-1 is a timer, else its signal.
+    ''' </summary>
+    Private Sub ShowInputText(ByVal Logic As String, ByVal InputNo As Integer)
+        Dim Kind As String = "_In"
+        If InputNo > 1 AndAlso Diagram.Gates(InputNo - 2).GatePanel.IsTimer Then Kind = "_Tim"
+        Dim Key As String = "PF_LG" & Logic & Kind & InputNo
+        If MySettings.Settings.ContainsKey(Key) Then Diagram.SetInputText(InputNo, MySettings.Settings(Key).Text.Trim)
     End Sub
 End Class
