@@ -3,6 +3,7 @@
 set -u
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+export PATH="$PWD/stubs:$PATH"
 passed=0; failed=0; status=0
 log=$(mktemp)
 

@@ -9,6 +9,8 @@ Public Class MDIForm1
     Friend WithEvents mnuExit As New ToolStripMenuItem With {.Name = "mnuExit", .Tag = "Res10_MDI_M10"}
     Friend WithEvents mnuEdit As New ToolStripMenuItem With {.Name = "mnuEdit", .Tag = "Res10_MDI_M2"}
     ''' <summary>The image is a blank placeholder.</summary>
+    Friend WithEvents mnuHelp As New ToolStripMenuItem With {.Name = "mnuHelp", .Tag = "Res10_MDI_M5"}
+    Friend WithEvents mnuUpgrade As New ToolStripMenuItem With {.Name = "mnuUpgrade", .Tag = "Res10_MDI_5"}
     Friend WithEvents mnuCopy As New ToolStripMenuItem With {.Name = "mnuCopy", .Tag = "Res10_MDI_B20", .Image = New Bitmap(16, 16), .ShortcutKeys = Keys.Control Or Keys.C}
 
     Public Sub New()
@@ -18,7 +20,8 @@ Public Class MDIForm1
         Size = New Size(1000, 720)
         mnuFile.DropDownItems.Add(mnuExit)
         mnuEdit.DropDownItems.Add(mnuCopy)
-        MainMenu.Items.AddRange(New ToolStripItem() {mnuFile, mnuEdit})
+        mnuHelp.DropDownItems.Add(mnuUpgrade)
+        MainMenu.Items.AddRange(New ToolStripItem() {mnuFile, mnuEdit, mnuHelp})
         MainMenuStrip = MainMenu
         Controls.Add(MainMenu)
     End Sub
@@ -36,6 +39,28 @@ Public Class MDIForm1
     Private Sub mnuCopy_Click(sender As Object, e As EventArgs) Handles mnuCopy.Click
         If frmNastavitve.Diagram IsNot Nothing Then frmNastavitve.Diagram.CopyDiagram()
     End Sub
+
+    Private Sub mnuUpgrade_Click(sender As Object, e As EventArgs) Handles mnuUpgrade.Click
+        CheckForUpgrades()
+    End Sub
+
+    ''' <summary>
+    ''' Downloads the upgrade-info file from the upgrade site and lists its upgrades; when the site
+    ''' cannot be reached, says so.
+    ''' </summary>
+    Friend Function CheckForUpgrades() As frmUpgrades
+        Dim Upgrades As New frmUpgrades
+        Try
+            Upgrades.Web.DownloadUgiFile(3000)
+        Catch ex As Exception
+            Upgrades.Dispose()
+            Msg_NapakaInternetConnection()
+            Return Nothing
+        End Try
+        Upgrades.LoadUgiFile(Application.StartupPath & "\" & MyApp.UgiFileName)
+        Upgrades.Show(Me)
+        Return Upgrades
+    End Function
 
     Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
         Close()

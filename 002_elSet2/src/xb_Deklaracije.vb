@@ -104,6 +104,8 @@ End Class
 
 Public Class objApp
     Public DataFileName As String = "elSet2.dat"
+    ''' <summary>The upgrade-info file on the upgrade site, downloaded beside the program.</summary>
+    Public UgiFileName As String = "elSet2.ugi"
     ''' <summary>The settings editor's tree: key, parent key, text (a ResLang key or plain).</summary>
     Public Nodes As New List(Of String())
 End Class
