@@ -49,14 +49,13 @@ Public Class MDIForm1
     ''' cannot be reached, says so.
     ''' </summary>
     Friend Function CheckForUpgrades() As frmUpgrades
-        Dim Upgrades As New frmUpgrades
         Try
-            Upgrades.Web.DownloadUgiFile(3000)
+            Call New objWebDownload().DownloadUgiFile(3000)
         Catch ex As Exception
-            Upgrades.Dispose()
             Msg_NapakaInternetConnection()
             Return Nothing
         End Try
+        Dim Upgrades As New frmUpgrades
         Upgrades.LoadUgiFile(Application.StartupPath & "\" & MyApp.UgiFileName)
         Upgrades.Show(Me)
         Return Upgrades

@@ -10,7 +10,6 @@ Public Class frmUpgrades
     Friend WithEvents lvwUpgrades As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .MultiSelect = False, .HideSelection = False}
     Friend WithEvents btnDownload As New Button With {.Dock = DockStyle.Right, .Width = 110, .Tag = "Res10_MDI_5_4"}
     Friend WithEvents btnHistory As New Button With {.Dock = DockStyle.Right, .Width = 110, .Tag = "Res10_MDI_5_5"}
-    Friend Web As New objWebDownload
 
     Public Sub New()
         Tag = "Res10_MDI_5_6"
@@ -47,13 +46,13 @@ Public Class frmUpgrades
 
     Private Sub btnDownload_Click(sender As Object, e As EventArgs) Handles btnDownload.Click
         If lvwUpgrades.SelectedItems.Count = 0 Then Exit Sub
-        Web.DownloadUpgrade(lvwUpgrades.SelectedItems(0).Text)
+        Call New objWebDownload().DownloadUpgrade(lvwUpgrades.SelectedItems(0).Text)
     End Sub
 
     Private Sub btnHistory_Click(sender As Object, e As EventArgs) Handles btnHistory.Click
         If lvwUpgrades.SelectedItems.Count = 0 Then Exit Sub
         Try
-            Web.DownloadHistoryFile(lvwUpgrades.SelectedItems(0).SubItems(2).Text)
+            Call New objWebDownload().DownloadHistoryFile(lvwUpgrades.SelectedItems(0).SubItems(2).Text)
         Catch ex As Net.WebException
             Msg_NapakaInternetConnection()
         End Try
