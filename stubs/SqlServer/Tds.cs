@@ -13,10 +13,8 @@ namespace SqlServerStandIn
 {
     static class TdsTypes
     {
-        public const byte Int1 = 0x30, Bit = 0x32, Int2 = 0x34, Int4 = 0x38, DateTime4 = 0x3A, Flt4 = 0x3B, Money = 0x3C, DateTime = 0x3D, Flt8 = 0x3E, Int8 = 0x7F;
-        public const byte Guid = 0x24, IntN = 0x26, DateN = 0x28, TimeN = 0x29, DateTime2N = 0x2A, DateTimeOffsetN = 0x2B;
-        public const byte BitN = 0x68, DecimalN = 0x6A, NumericN = 0x6C, FltN = 0x6D, MoneyN = 0x6E, DateTimeN = 0x6F;
-        public const byte BigVarBinary = 0xA5, BigVarChar = 0xA7, BigBinary = 0xAD, BigChar = 0xAF, NVarChar = 0xE7, NChar = 0xEF, Text = 0x23, NText = 0x63;
+        public const byte Guid = 0x24, IntN = 0x26, DateTime2N = 0x2A, BitN = 0x68, FltN = 0x6D, DateTimeN = 0x6F;
+        public const byte BigVarBinary = 0xA5, BigVarChar = 0xA7, NVarChar = 0xE7;
         public static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 }; // Latin1_General_CI_AS
     }
 
@@ -244,116 +242,75 @@ namespace SqlServerStandIn
 
         public sealed class TypeInfo { public byte Type; public int MaxLength; public byte Scale; }
 
+        /// <summary>The types the client sends for DbHelper's parameters and the bulk-copied columns.</summary>
         public TypeInfo ReadTypeInfo()
         {
             var t = new TypeInfo { Type = Byte() };
             switch (t.Type)
             {
-                case TdsTypes.IntN: case TdsTypes.BitN: case TdsTypes.FltN: case TdsTypes.MoneyN: case TdsTypes.DateTimeN: case TdsTypes.Guid:
+                case TdsTypes.IntN: case TdsTypes.BitN: case TdsTypes.FltN: case TdsTypes.DateTimeN: case TdsTypes.Guid:
                     t.MaxLength = Byte(); break;
-                case TdsTypes.DecimalN: case TdsTypes.NumericN:
-                    t.MaxLength = Byte(); Byte(); t.Scale = Byte(); break;
-                case TdsTypes.DateTime2N: case TdsTypes.TimeN: case TdsTypes.DateTimeOffsetN:
+                case TdsTypes.DateTime2N:
                     t.Scale = Byte(); break;
-                case TdsTypes.DateN: break;
-                case TdsTypes.NVarChar: case TdsTypes.NChar: case TdsTypes.BigVarChar: case TdsTypes.BigChar:
+                case TdsTypes.NVarChar: case TdsTypes.BigVarChar:
                     t.MaxLength = UShort(); Take(5); break;
-                case TdsTypes.BigVarBinary: case TdsTypes.BigBinary:
+                case TdsTypes.BigVarBinary:
                     t.MaxLength = UShort(); break;
-                case TdsTypes.NText: case TdsTypes.Text:
-                    t.MaxLength = Int(); Take(5); break;
-                case TdsTypes.Int1: t.MaxLength = 1; break;
-                case TdsTypes.Bit: t.MaxLength = 1; break;
-                case TdsTypes.Int2: t.MaxLength = 2; break;
-                case TdsTypes.Int4: case TdsTypes.Flt4: case TdsTypes.DateTime4: t.MaxLength = 4; break;
-                case TdsTypes.Int8: case TdsTypes.Flt8: case TdsTypes.DateTime: case TdsTypes.Money: t.MaxLength = 8; break;
                 default: throw new SqlError(8016, "The stand-in does not read TDS type 0x" + t.Type.ToString("X2") + ".");
             }
             return t;
         }
 
-        bool Fixed(byte type) => type is TdsTypes.Int1 or TdsTypes.Bit or TdsTypes.Int2 or TdsTypes.Int4 or TdsTypes.Flt4 or TdsTypes.DateTime4
-            or TdsTypes.Int8 or TdsTypes.Flt8 or TdsTypes.DateTime or TdsTypes.Money;
-
         public object ReadValue(TypeInfo t)
         {
-            switch (t.Type)
+            if (t.Type is TdsTypes.NVarChar or TdsTypes.BigVarChar or TdsTypes.BigVarBinary)
             {
-                case TdsTypes.NVarChar: case TdsTypes.NChar: case TdsTypes.BigVarChar: case TdsTypes.BigChar: case TdsTypes.BigVarBinary: case TdsTypes.BigBinary:
-                    {
-                        byte[] bytes;
-                        if (t.MaxLength == 0xFFFF)
-                        {
-                            long total = Long();
-                            if (total == -1) return null;
-                            var ms = new MemoryStream();
-                            for (int chunk = Int(); chunk != 0; chunk = Int()) ms.Write(Take(chunk));
-                            bytes = ms.ToArray();
-                        }
-                        else
-                        {
-                            int len = UShort();
-                            if (len == 0xFFFF) return null;
-                            bytes = Take(len);
-                        }
-                        return t.Type switch
-                        {
-                            TdsTypes.NVarChar or TdsTypes.NChar => Encoding.Unicode.GetString(bytes),
-                            TdsTypes.BigVarChar or TdsTypes.BigChar => Encoding.Latin1.GetString(bytes),
-                            _ => bytes,
-                        };
-                    }
-                case TdsTypes.NText: case TdsTypes.Text:
-                    {
-                        int ptr = Byte();
-                        if (ptr == 0) return null;
-                        Take(ptr + 8);
-                        var bytes = Take(Int());
-                        return t.Type == TdsTypes.NText ? Encoding.Unicode.GetString(bytes) : Encoding.Latin1.GetString(bytes);
-                    }
+                byte[] bytes;
+                if (t.MaxLength == 0xFFFF)
+                {
+                    // (max): partly length-prefixed chunks
+                    long total = Long();
+                    if (total == -1) return null;
+                    var ms = new MemoryStream();
+                    for (int chunk = Int(); chunk != 0; chunk = Int()) ms.Write(Take(chunk));
+                    bytes = ms.ToArray();
+                }
+                else
+                {
+                    int len = UShort();
+                    if (len == 0xFFFF) return null;
+                    bytes = Take(len);
+                }
+                return t.Type switch
+                {
+                    TdsTypes.NVarChar => Encoding.Unicode.GetString(bytes),
+                    TdsTypes.BigVarChar => Encoding.Latin1.GetString(bytes),
+                    _ => bytes,
+                };
             }
-            int length = Fixed(t.Type) ? t.MaxLength : Byte();
+            int length = Byte();
             if (length == 0) return null;
             var b = Take(length);
             switch (t.Type)
             {
-                case TdsTypes.IntN: case TdsTypes.Int1: case TdsTypes.Int2: case TdsTypes.Int4: case TdsTypes.Int8:
+                case TdsTypes.IntN:
                     return length switch { 1 => (long)b[0], 2 => (long)BitConverter.ToInt16(b, 0), 4 => (long)BitConverter.ToInt32(b, 0), _ => BitConverter.ToInt64(b, 0) };
-                case TdsTypes.BitN: case TdsTypes.Bit: return b[0] != 0;
-                case TdsTypes.FltN: case TdsTypes.Flt4: case TdsTypes.Flt8:
-                    return length == 4 ? (double)BitConverter.ToSingle(b, 0) : BitConverter.ToDouble(b, 0);
-                case TdsTypes.MoneyN: case TdsTypes.Money:
-                    return length == 4 ? BitConverter.ToInt32(b, 0) / 10000.0 : (((long)BitConverter.ToInt32(b, 0) << 32) | BitConverter.ToUInt32(b, 4)) / 10000.0;
+                case TdsTypes.BitN: return b[0] != 0;
+                case TdsTypes.FltN: return length == 4 ? (double)BitConverter.ToSingle(b, 0) : BitConverter.ToDouble(b, 0);
                 case TdsTypes.Guid: return new Guid(b);
-                case TdsTypes.DecimalN: case TdsTypes.NumericN:
-                    {
-                        decimal m = 0;
-                        for (int k = length - 1; k >= 1; k--) m = m * 256 + b[k];
-                        m /= (decimal)Math.Pow(10, t.Scale);
-                        return b[0] == 1 ? m : -m;
-                    }
-                case TdsTypes.DateTimeN: case TdsTypes.DateTime: case TdsTypes.DateTime4:
+                case TdsTypes.DateTimeN:
                     if (length == 4) return new DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(b, 0)).AddMinutes(BitConverter.ToUInt16(b, 2));
                     return new DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(b, 0)).AddTicks((long)Math.Round(BitConverter.ToUInt32(b, 4) * (TimeSpan.TicksPerSecond / 300.0)));
-                case TdsTypes.DateN: return DateTime.MinValue.AddDays(b[0] | b[1] << 8 | b[2] << 16);
-                case TdsTypes.DateTime2N: case TdsTypes.DateTimeOffsetN:
+                default: // DateTime2N: time in 10^-scale seconds, then days since 0001-01-01
                     {
-                        int timeLength = length - 3 - (t.Type == TdsTypes.DateTimeOffsetN ? 2 : 0);
+                        int timeLength = length - 3;
                         long time = 0;
                         for (int k = timeLength - 1; k >= 0; k--) time = time * 256 + b[k];
                         for (int s = t.Scale; s < 7; s++) time *= 10;
                         int days = b[timeLength] | b[timeLength + 1] << 8 | b[timeLength + 2] << 16;
                         return DateTime.MinValue.AddDays(days).AddTicks(time);
                     }
-                case TdsTypes.TimeN:
-                    {
-                        long time = 0;
-                        for (int k = length - 1; k >= 0; k--) time = time * 256 + b[k];
-                        for (int s = t.Scale; s < 7; s++) time *= 10;
-                        return new TimeSpan(time).ToString();
-                    }
             }
-            throw new SqlError(8016, "The stand-in does not read TDS type 0x" + t.Type.ToString("X2") + ".");
         }
     }
 }
