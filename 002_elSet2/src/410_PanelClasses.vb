@@ -229,6 +229,29 @@ Friend Class FmtTableLayoutPanel
     Private Sub Control_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
         RaiseEvent MouseDownEvent(sender, e)
     End Sub
+    ' Mono's DrawToBitmap paints no child controls, and a diagram is made of nothing else:
+    ' paint the panel and each visible child at its place.
+    Friend Shadows Sub DrawToBitmap(ByVal bitmap As Bitmap, ByVal targetBounds As Rectangle)
+        Using g As Graphics = Graphics.FromImage(bitmap)
+            g.SetClip(targetBounds)
+            g.TranslateTransform(targetBounds.X, targetBounds.Y)
+            PaintControl(Me, g)
+        End Using
+    End Sub
+    Private Sub PaintControl(ByVal Ctrl As Control, ByVal g As Graphics)
+        Dim Area As New Rectangle(Point.Empty, Ctrl.Size)
+        InvokePaintBackground(Ctrl, New PaintEventArgs(g, Area))
+        InvokePaint(Ctrl, New PaintEventArgs(g, Area))
+        For i = Ctrl.Controls.Count - 1 To 0 Step -1
+            Dim Child As Control = Ctrl.Controls(i)
+            If Not Child.Visible Then Continue For
+            Dim State As Drawing2D.GraphicsState = g.Save()
+            g.TranslateTransform(Child.Left, Child.Top)
+            g.IntersectClip(New Rectangle(Point.Empty, Child.Size))
+            PaintControl(Child, g)
+            g.Restore(State)
+        Next
+    End Sub
 End Class
 Friend Class FmtLabel
     Inherits Label

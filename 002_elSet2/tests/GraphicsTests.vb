@@ -27,6 +27,29 @@ Public Class GraphicsTests
     End Sub
 
     <Fact>
+    Public Sub CopyingADiagramLeavesAPictureOfItsGatesAndLines()
+        Dim f As frmNastavitve = Global.elSet2.My.MyProject.Forms.frmNastavitve
+        f.Show()
+        f.SelectSetting("PF_LG1_Tit")
+        Dim d As LogFunDiagram = f.Diagram
+        Clipboard.Clear()
+        d.CopyDiagram()
+        Assert.True(Clipboard.ContainsImage())
+        ' The same drawing call as the copy; a process under Mono cannot read its own clipboard back.
+        Dim Picture As New Bitmap(d.Width + 2, d.Height + 6)
+        d.DrawToBitmap(Picture, New Rectangle(1, 1, d.Width + 1, d.Height + 5))
+        Dim Frame As Control = d.Gates(0).GatePanel
+        Dim Line As Control = d.Controls.OfType(Of DiagramLine)().First().Controls(0).Controls(0)
+        For Each Spot In {New With {.Ctrl = Frame, .Dark = True, .X = Frame.Width \ 2, .Y = 0},
+                          New With {.Ctrl = Frame, .Dark = False, .X = 2, .Y = Frame.Height - 3},
+                          New With {.Ctrl = Line, .Dark = True, .X = Line.Width \ 2, .Y = 0}}
+            Dim At As Point = d.PointToClient(Spot.Ctrl.PointToScreen(New Point(Spot.X + 1, Spot.Y + 1)))
+            Assert.Equal(Spot.Dark, Picture.GetPixel(At.X, At.Y).GetBrightness() < 0.5)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub AnInactiveLogicIsDrawnGreyInTheSummary()
         Dim Summary As New LogFunSummary
         Dim Active As Control = Summary.Controls(0).Controls(0).Controls(0).Controls.Find("Tit", True)(0)
