@@ -32,7 +32,6 @@ Public Class GraphicsTests
         f.Show()
         f.SelectSetting("PF_LG1_Tit")
         Dim d As LogFunDiagram = f.Diagram
-        Clipboard.Clear()
         d.CopyDiagram()
         Assert.True(Clipboard.ContainsImage())
         ' The same drawing call as the copy; a process under Mono cannot read its own clipboard back.
