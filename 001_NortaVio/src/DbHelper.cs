@@ -1070,7 +1070,7 @@ namespace NortaVio
             Dictionary<LocationAlarmSetting, DataRow> lastDateRow = new Dictionary<LocationAlarmSetting, DataRow>();
             foreach (KeyValuePair<byte, LocationAlarmSetting> askvp in localarmSetting)
             {
-                var t = miqenData.AsEnumerable().Where(al => al.Field<byte>("Alarm") == askvp.Key).LastOrDefault();
+                var t = miqenData.AsEnumerable().Where(al => al.Field<byte?>("Alarm") == askvp.Key).LastOrDefault();
                 if(t!=null)
                     lastDateRow.Add(askvp.Value, t);
             }
@@ -1426,7 +1426,7 @@ namespace NortaVio
                             INSERT INTO LastAlarms (DeviceId, LocationId, ResultTypeId, Timestamp, Value, ConditionValue, TFunction, Num, Status, Condition, Duration) 
                             VALUES (@DeviceId, @LocationId, @ResultTypeId, @Timestamp, @Value, @ConditionValue, @TFunction, @Num, @Status, @Condition, @Duration) 
                             ELSE
-                            UPDATE LastAlarms SET Value = @Value, ConditionValue = @ConditionValue, TFunction = @TFunction, Condition = @Condition, Duration = @Duration";
+                            UPDATE LastAlarms SET Value = @Value, ConditionValue = @ConditionValue, TFunction = @TFunction, Condition = @Condition, Duration = @Duration WHERE DeviceId = @DeviceId AND LocationId = @LocationId AND ResultTypeId = @ResultTypeId AND Timestamp = @Timestamp AND Num = @Num AND Status = @Status";
                             myCommand = new SqlCommand(cmdText, myConnection);
                             myCommand.Parameters.Add("@DeviceId", SqlDbType.Int);
                             myCommand.Parameters["@DeviceId"].Value = d.Key.DeviceId;
@@ -1462,7 +1462,7 @@ namespace NortaVio
                             INSERT INTO LastAlarms (DeviceId, LocationId, ResultTypeId, Timestamp, Value, ConditionValue, TFunction, Num, Status, Condition) 
                             VALUES (@DeviceId, @LocationId, @ResultTypeId, @Timestamp, @Value, @ConditionValue, @TFunction, @Num, @Status, @Condition) 
                             ELSE
-                            UPDATE LastAlarms SET Value = @Value, ConditionValue = @ConditionValue, TFunction = @TFunction, Condition = @Condition";
+                            UPDATE LastAlarms SET Value = @Value, ConditionValue = @ConditionValue, TFunction = @TFunction, Condition = @Condition WHERE DeviceId = @DeviceId AND LocationId = @LocationId AND ResultTypeId = @ResultTypeId AND Timestamp = @Timestamp AND Num = @Num AND Status = @Status";
                                 myCommand = new SqlCommand(cmdText, myConnection);
                                 myCommand.Parameters.Add("@DeviceId", SqlDbType.Int);
                                 myCommand.Parameters["@DeviceId"].Value = d.Key.DeviceId;

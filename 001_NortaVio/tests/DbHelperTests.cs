@@ -186,6 +186,8 @@ public class DbHelperTests : IClassFixture<StandInServer>
         var table = Alarms();
         table.Rows.Add((byte)1, true, new DateTime(2024, 5, 1, 10, 0, 0), new DateTime(2024, 5, 1, 10, 5, 0));
         table.Rows.Add((byte)255, false, new DateTime(2024, 5, 1, 11, 0, 0), DBNull.Value);
+        // A row without an alarm number is left out, not a failure.
+        table.Rows.Add(DBNull.Value, true, new DateTime(2024, 5, 1, 12, 0, 0), new DateTime(2024, 5, 1, 12, 1, 0));
         Assert.Equal(0, db.ImportAlarmRecorder(setting, table));
 
         var rows = server.Query("SELECT Num, Status, Timestamp, Duration FROM Alarms WHERE LocationId = @p0 ORDER BY Timestamp", location);
@@ -198,6 +200,9 @@ public class DbHelperTests : IClassFixture<StandInServer>
         Assert.Equal(0, db.ImportAlarmRecorder(setting, table));
         Assert.Contains("UPDATE 3 rows.", messages);
         Assert.Equal(3, server.Query("SELECT COUNT(*) FROM Alarms WHERE LocationId = @p0", location)[0][0]);
+        // The second import updates each alarm's own LastAlarms row, keeping its limit.
+        Assert.Equal(new object[] { 100.0, 0.0 },
+            server.Query("SELECT ConditionValue FROM LastAlarms WHERE LocationId = @p0 ORDER BY Timestamp", location).Select(r => r[0]));
     }
 
     [Fact]
