@@ -18,16 +18,16 @@ namespace Oscillography
         {
             get 
             { 
-                // A name without any underscore is treated as having no trigger label.
-                if(name == null || name.IndexOf("_") == -1)
+                // A name without any underscore, or too short to reach index 24, has no trigger label.
+                if(name == null || name.IndexOf("_") == -1 || name.Length < 24)
                 {
 
                     return null;
                 }
                 else
                 {
-                    // Everything from index 24 onward is the label, so a name shorter than 24
-                    // characters throws here; underscores in the label become spaces.
+                    // Everything from index 24 onward is the label; underscores in the label
+                    // become spaces.
                     return (name.Substring(24)).Replace("_", " ");
 
                 }

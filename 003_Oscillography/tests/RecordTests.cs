@@ -23,6 +23,7 @@ public class RecordTests : IDisposable
         var record = new Record("plainrecord");
         Assert.Null(record.TriggerName);
         Assert.True((DateTime.Now - record.TriggerTime).Duration() < TimeSpan.FromMinutes(1));
+        Assert.Null(new Record("rec_1").TriggerName);
     }
 
     [Fact]
