@@ -107,7 +107,7 @@ public static class NortaVioExample
         table.Columns.Add("Start", typeof(DateTime));
         table.Columns.Add("End", typeof(DateTime));
         foreach (var f in Csv(file).Skip(1))
-            table.Rows.Add(byte.Parse(f[0]), f[1] == "" ? DBNull.Value : bool.Parse(f[1]),
+            table.Rows.Add(f[0] == "" ? DBNull.Value : byte.Parse(f[0]), f[1] == "" ? DBNull.Value : bool.Parse(f[1]),
                 f[2] == "" ? DBNull.Value : DateTime.Parse(f[2], CultureInfo.InvariantCulture),
                 f[3] == "" ? DBNull.Value : DateTime.Parse(f[3], CultureInfo.InvariantCulture));
         return table;
