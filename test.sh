@@ -13,20 +13,20 @@ count_dotnet() { # "Passed!  - Failed:     0, Passed:     5, ..."
   passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
 }
 
-for example in 003_Oscillography/example 001_NortaVio/example; do
+for example in Oscillography/example NortaVio/example; do
   ls "$example"/*.csproj >/dev/null 2>&1 && { dotnet build "$example" -nologo -v q || status=1; }
 done
 
-for proj in 003_Oscillography/tests 001_NortaVio/tests; do
+for proj in Oscillography/tests NortaVio/tests; do
   ls "$proj"/*.csproj >/dev/null 2>&1 || continue
   dotnet test "$proj" -nologo 2>&1 | tee "$log"
   [ "${PIPESTATUS[0]}" -eq 0 ] || status=1
   count_dotnet
 done
 
-if dotnet build 002_elSet2/tests/elSet2.Tests.vbproj -nologo -v q; then
+if dotnet build elSet2/tests/elSet2.Tests.vbproj -nologo -v q; then
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-  xvfb-run -a mono "$runner" 002_elSet2/tests/bin/Debug/net48/elSet2.Tests.dll -parallel none 2>&1 | tee "$log"
+  xvfb-run -a mono "$runner" elSet2/tests/bin/Debug/net48/elSet2.Tests.dll -parallel none 2>&1 | tee "$log"
   [ "${PIPESTATUS[0]}" -eq 0 ] || status=1
   total=$(grep -oE 'Total: [0-9]+' "$log" | tail -1 | grep -oE '[0-9]+')
   errors=$(grep -oE 'Errors: [0-9]+' "$log" | tail -1 | grep -oE '[0-9]+')
