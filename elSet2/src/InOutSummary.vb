@@ -16,8 +16,8 @@ Friend Class InOutSummary : Inherits Panel
 
     Friend Sub New(ByVal SettObject As ObjMainSettings)
         Me.Dock = DockStyle.Fill
-        ' Grows by each row's height in PanelAddRow. The top-docked table then fits its rows
-        ' exactly, and this panel scrolls.
+        ' Starts at its padding, set below, and grows by each row's height in PanelAddRow. The
+        ' top-docked table then fits its rows exactly, and this panel scrolls.
         TablePanel.Height = 0
 
         Me.AutoScroll = True
@@ -25,6 +25,7 @@ Friend Class InOutSummary : Inherits Panel
         With TablePanel
             .Dock = DockStyle.Top
             .Padding = New Padding(3, 3, 3, 3)
+            .Height = .Padding.Vertical
             .ColumnCount = 1
             .ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100))
         End With

@@ -74,6 +74,9 @@ Public Class GraphicsTests
         Dim Relay1 As objSummaryGrid = Table.Controls(4)
         Assert.Equal("Overcurrent 1 - Trip", Relay1.Rows(1).Cells(1).Value)
         Assert.Equal("LED - LED 1", Table.Controls(11).Text)
+        ' The table is as tall as its rows and padding, so the last grid is not cut off.
+        Dim Last As Control = Table.Controls(Table.Controls.Count - 1)
+        Assert.Equal(Table.DisplayRectangle.Bottom, Last.Bottom)
     End Sub
 
     <Fact>
