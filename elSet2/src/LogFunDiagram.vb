@@ -216,7 +216,9 @@ Friend Class LogFunDiagram
             'belo podlago
             g.Clear(SystemColors.Window) 'White
             'Narišem rob
-            g.DrawRectangle(New Pen(SystemColors.WindowText, 1), 0, 0, MyBitmap.Width - 1, MyBitmap.Height - 1)
+            Using BorderPen As New Pen(SystemColors.WindowText, 1)
+                g.DrawRectangle(BorderPen, 0, 0, MyBitmap.Width - 1, MyBitmap.Height - 1)
+            End Using
 
         End Using
         DrawToBitmap(MyBitmap, New Rectangle(1, 1, Width + 1, Height + 5))
