@@ -97,6 +97,11 @@ Public Class objWebDownload
         TotalBytesReceived = Double.Parse(e.BytesReceived.ToString)
         TotalBytesToReceive = Double.Parse(e.TotalBytesToReceive.ToString)
 
+        If TotalBytesToReceive <= 0 Then
+            Application.DoEvents()
+            Exit Sub
+        End If
+
         PercentageCompleted = (TotalBytesReceived / TotalBytesToReceive) * 100
 
         objStatus.Text = strFileName & " (" & Integer.Parse(Math.Truncate(PercentageCompleted).ToString) & "%)"

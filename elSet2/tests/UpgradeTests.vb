@@ -84,6 +84,38 @@ Public Class UpgradeTests
     End Sub
 
     <Fact>
+    Public Sub AnUpgradeFromASiteThatSendsNoLengthShowsNoNegativeProgress()
+        DeleteFile(Path.Combine(Upgrades, "elSet2_2.2.0.upg"))
+        Dim Body As Byte() = File.ReadAllBytes(Path.Combine(Site.Folder, "elSet2_2.2.0.upg"))
+        Dim SendRest As New Threading.ManualResetEventSlim
+        Using Chunked As New HttpListener
+            MyOptions.UpgradeURL = "http://127.0.0.1:" & UpgradeSite.FreePort() & "/"
+            Chunked.Prefixes.Add(MyOptions.UpgradeURL)
+            Chunked.Start()
+            Chunked.BeginGetContext(Sub(Request)
+                                        Dim Answer As HttpListenerResponse = Chunked.EndGetContext(Request).Response
+                                        Answer.SendChunked = True
+                                        Answer.OutputStream.Write(Body, 0, 10)
+                                        Answer.OutputStream.Flush()
+                                        SendRest.Wait(5000)
+                                        Answer.OutputStream.Write(Body, 10, Body.Length - 10)
+                                        Answer.Close()
+                                    End Sub, Nothing)
+            Call New objWebDownload().DownloadUpgrade("elSet2_2.2.0.upg")
+            Dim Status As Form = Application.OpenForms.OfType(Of frmStatusDownloadWeb)().Single()
+            For i As Integer = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+            Next
+            ' Part of the file has come, of a size the site did not give: no percentage yet.
+            Assert.Equal("elSet2_2.2.0.upg", Status.Text)
+            SendRest.Set()
+            WaitForDownload("elSet2_2.2.0.upg")
+        End Using
+        Assert.Equal(Body, File.ReadAllBytes(Path.Combine(Upgrades, "elSet2_2.2.0.upg")))
+    End Sub
+
+    <Fact>
     Public Sub AnUnreachableSiteFailsTheCheck()
         MyOptions.UpgradeURL = "http://127.0.0.1:" & UpgradeSite.FreePort() & "/"
         DeleteFile(Path.Combine(Application.StartupPath, MyApp.UgiFileName))
